@@ -28,12 +28,11 @@ Public Class _04b_FileSelectA
 
     Private Sub chkBootloader_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBootloader.CheckedChanged
         If loading_check = False Then
-            ' Lets the relative flash paths below resolve under TempDir.
             ChDir(TempDir)
             If chkBootloader.Checked = False Then
                 chkBootloader.Checked = False
-                If File.Exists("flash\bootloader.bin") = True Then
-                    File.Delete("flash\bootloader.bin")
+                If File.Exists(TempDir + "\flash\bootloader.bin") = True Then
+                    File.Delete(TempDir + "\flash\bootloader.bin")
                 End If
                 FlashBootloader = False
                 txtBootloader.Text = ""
@@ -81,8 +80,8 @@ Public Class _04b_FileSelectA
             ChDir(TempDir)
             If chkKernel.Checked = False Then
                 chkKernel.Checked = False
-                If File.Exists("flash\kernel.img") = True Then
-                    File.Delete("flash\kernel.img")
+                If File.Exists(TempDir + "\flash\kernel.img") = True Then
+                    File.Delete(TempDir + "\flash\kernel.img")
                 End If
                 FlashKernel = False
                 txtKernel.Text = ""

@@ -1,0 +1,80 @@
+Imports System.IO.Compression
+
+Public Class PackageTests
+    ''' <summary>Makes a bundle: a zip holding pkg.zip (the images) and pkg.md5.</summary>
+    Private Function MakeBundle(ByVal md5 As String) As String
+        Dim images As String = MakeFile("pkg.zip", {})
+        File.Delete(images)
+        Using pkg = ZipFile.Open(images, ZipArchiveMode.Create)
+            For Each name In {"bootloader.bin", "kernel.img", "system.img"}
+                Using w As New StreamWriter(pkg.CreateEntry(name).Open())
+                    w.Write("image " & name)
+                End Using
+            Next
+        End Using
+        File.WriteAllText(Path.Combine(Path.GetDirectoryName(images), "pkg.md5"),
+                          If(md5, A500APXFlash.MD5.GetMD5Hash(images)))
+        Dim bundle As String = images & ".a500apx"
+        Using b = ZipFile.Open(bundle, ZipArchiveMode.Create)
+            b.CreateEntryFromFile(images, "pkg.zip")
+            b.CreateEntryFromFile(Path.Combine(Path.GetDirectoryName(images), "pkg.md5"), "pkg.md5")
+        End Using
+        Return bundle
+    End Function
+
+    Private ReadOnly Property Flash As String
+        Get
+            Return Path.Combine(A500APXFlash.Globals.TempDir, "flash")
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub BundleIsUnpackedWithItsImagesMarked()
+        StartIn("package")
+        Try
+            Dim bundle As String = MakeBundle(Nothing)
+            Answer(Pick(bundle))
+            Forms._04a_PackageSelect.btnBrowse.PerformClick()
+            Assert.Equal("image kernel.img", File.ReadAllText(Path.Combine(Flash, "kernel.img")))
+            Assert.True(A500APXFlash.Globals.FlashBootloader)
+            Assert.True(A500APXFlash.Globals.FlashKernel)
+            Assert.True(A500APXFlash.Globals.FlashSystem)
+            Assert.False(A500APXFlash.Globals.FlashRecovery)
+            Assert.True(Forms._04a_PackageSelect.btnNext.Enabled)
+
+            Forms._04a_PackageSelect.btnNext.PerformClick()
+            Assert.True(Forms._05_EnterAPX.Visible)
+            Forms._05_EnterAPX.btnBack.PerformClick()
+            Assert.True(Forms._04a_PackageSelect.Visible)
+        Finally
+            Finish()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FileThatIsNoZipIsRefused()
+        StartIn("package")
+        Try
+            Dim seen = Answer(Pick(MakeFile("bad.a500apx", {1, 2, 3})), Dismiss)
+            Forms._04a_PackageSelect.btnBrowse.PerformClick()
+            Assert.Equal({"DialogForm", "MessageBoxForm"}, seen)
+            Assert.False(Forms._04a_PackageSelect.btnNext.Enabled)
+        Finally
+            Finish()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Md5MismatchStagesNothing()
+        StartIn("package")
+        Try
+            Answer(Pick(MakeBundle("00000000000000000000000000000000")))
+            Forms._04a_PackageSelect.btnBrowse.PerformClick()
+            Assert.False(Directory.Exists(Flash))
+            Assert.False(A500APXFlash.Globals.FlashKernel)
+            Assert.False(Forms._04a_PackageSelect.btnNext.Enabled)
+        Finally
+            Finish()
+        End Try
+    End Sub
+End Class
