@@ -28,7 +28,6 @@ Public Class _04b_FileSelectA
 
     Private Sub chkBootloader_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBootloader.CheckedChanged
         If loading_check = False Then
-            ChDir(TempDir)
             If chkBootloader.Checked = False Then
                 chkBootloader.Checked = False
                 If File.Exists(TempDir + "\flash\bootloader.bin") = True Then
@@ -77,7 +76,6 @@ Public Class _04b_FileSelectA
 
     Private Sub chkKernel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKernel.CheckedChanged
         If loading_check = False Then
-            ChDir(TempDir)
             If chkKernel.Checked = False Then
                 chkKernel.Checked = False
                 If File.Exists(TempDir + "\flash\kernel.img") = True Then
