@@ -2,6 +2,8 @@ Imports System.IO
 Public Class _04a_PackageSelect
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
+        ' A cancelled dialog keeps the bundle already staged, and Next as it was.
+        Dim staged As Boolean = btnNext.Enabled
         btnNext.Enabled = False
         Dim ofdZipSelect As New OpenFileDialog
 
@@ -11,7 +13,10 @@ Public Class _04a_PackageSelect
         ofdZipSelect.Multiselect = False
         ofdZipSelect.Title = "Please select an A500 APX Flash Tool Bundle..."
 
-        ofdZipSelect.ShowDialog()
+        If ofdZipSelect.ShowDialog() <> DialogResult.OK OrElse ofdZipSelect.FileName = "" Then
+            btnNext.Enabled = staged
+            Exit Sub
+        End If
         Dim FileName As String = ofdZipSelect.FileName
         txtPackagePath.Text = FileName
 
@@ -30,21 +35,27 @@ Public Class _04a_PackageSelect
             Exit Sub
         End Try
         lblStatus.Text = "Checking package contents' MD5 hash"
+        If Not File.Exists(TempDir & "\pkgtemp\pkg.zip") OrElse Not File.Exists(TempDir & "\pkgtemp\pkg.md5") Then
+            MsgBox("Please select a valid bundle!" & Chr(13) & Chr(10) & "It holds no pkg.zip or pkg.md5")
+            Exit Sub
+        End If
         Dim newMD5 As String = MD5.GetMD5Hash(TempDir & "\pkgtemp\pkg.zip")
         If My.Computer.FileSystem.ReadAllText(TempDir & "\pkgtemp\pkg.md5") = newMD5 Then
             lblStatus.Text = "All good! Unzipping the flash files"
             Directory.CreateDirectory(TempDir & "\flash")
             unzip(TempDir & "\pkgtemp\pkg.zip", TempDir & "\flash")
-            If File.Exists(TempDir & "\flash\bootloader.bin") Then FlashBootloader = True
-            If File.Exists(TempDir & "\flash\kernel.img") Then FlashKernel = True
-            If File.Exists(TempDir & "\flash\recovery.img") Then FlashRecovery = True
-            If File.Exists(TempDir & "\flash\flexrom.img") Then FlashFlexrom = True
-            If File.Exists(TempDir & "\flash\system.img") Then FlashSystem = True
-            If File.Exists(TempDir & "\flash\userdata.img") Then FlashData = True
-            If File.Exists(TempDir & "\flash\cache.img") Then FlashCache = True
+            FlashBootloader = File.Exists(TempDir & "\flash\bootloader.bin")
+            FlashKernel = File.Exists(TempDir & "\flash\kernel.img")
+            FlashRecovery = File.Exists(TempDir & "\flash\recovery.img")
+            FlashFlexrom = File.Exists(TempDir & "\flash\flexrom.img")
+            FlashSystem = File.Exists(TempDir & "\flash\system.img")
+            FlashData = File.Exists(TempDir & "\flash\userdata.img")
+            FlashCache = File.Exists(TempDir & "\flash\cache.img")
 
             lblStatus.Text = "Done. Please proceed"
             btnNext.Enabled = True
+        Else
+            lblStatus.Text = "The MD5 hash does not match. Please select a valid bundle"
         End If
     End Sub
 

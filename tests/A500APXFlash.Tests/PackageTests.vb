@@ -1,23 +1,23 @@
 Imports System.IO.Compression
 
 Public Class PackageTests
-    ''' <summary>Makes a bundle: a zip holding pkg.zip (the images) and pkg.md5.</summary>
-    Private Function MakeBundle(ByVal md5 As String) As String
-        Dim images As String = MakeFile("pkg.zip", {})
-        File.Delete(images)
-        Using pkg = ZipFile.Open(images, ZipArchiveMode.Create)
-            For Each name In {"bootloader.bin", "kernel.img", "system.img"}
+    ''' <summary>Makes a bundle: a zip holding pkg.zip (the images, three unless named) and pkg.md5.</summary>
+    Private Function MakeBundle(ByVal md5 As String, ByVal ParamArray images() As String) As String
+        Dim pkgZip As String = MakeFile("pkg.zip", {})
+        File.Delete(pkgZip)
+        Using pkg = ZipFile.Open(pkgZip, ZipArchiveMode.Create)
+            For Each name In If(images.Length > 0, images, {"bootloader.bin", "kernel.img", "system.img"})
                 Using w As New StreamWriter(pkg.CreateEntry(name).Open())
                     w.Write("image " & name)
                 End Using
             Next
         End Using
-        File.WriteAllText(Path.Combine(Path.GetDirectoryName(images), "pkg.md5"),
-                          If(md5, A500APXFlash.MD5.GetMD5Hash(images)))
-        Dim bundle As String = images & ".a500apx"
+        File.WriteAllText(Path.Combine(Path.GetDirectoryName(pkgZip), "pkg.md5"),
+                          If(md5, A500APXFlash.MD5.GetMD5Hash(pkgZip)))
+        Dim bundle As String = pkgZip & ".a500apx"
         Using b = ZipFile.Open(bundle, ZipArchiveMode.Create)
-            b.CreateEntryFromFile(images, "pkg.zip")
-            b.CreateEntryFromFile(Path.Combine(Path.GetDirectoryName(images), "pkg.md5"), "pkg.md5")
+            b.CreateEntryFromFile(pkgZip, "pkg.zip")
+            b.CreateEntryFromFile(Path.Combine(Path.GetDirectoryName(pkgZip), "pkg.md5"), "pkg.md5")
         End Using
         Return bundle
     End Function
@@ -40,6 +40,22 @@ Public Class PackageTests
             Assert.True(A500APXFlash.Globals.FlashKernel)
             Assert.True(A500APXFlash.Globals.FlashSystem)
             Assert.False(A500APXFlash.Globals.FlashRecovery)
+            Assert.True(Forms._04a_PackageSelect.btnNext.Enabled)
+
+            ' A second bundle with fewer images unmarks the ones it lacks.
+            bundle = MakeBundle(Nothing, "kernel.img")
+            Answer(Pick(bundle))
+            Forms._04a_PackageSelect.btnBrowse.PerformClick()
+            Assert.False(A500APXFlash.Globals.FlashBootloader)
+            Assert.False(A500APXFlash.Globals.FlashSystem)
+            Assert.True(A500APXFlash.Globals.FlashKernel)
+
+            ' Cancelling the next pick keeps the staged bundle.
+            Dim seen = Answer(Dismiss, Dismiss)
+            Forms._04a_PackageSelect.btnBrowse.PerformClick()
+            Assert.Equal({"DialogForm"}, seen)
+            Assert.Equal(bundle, Forms._04a_PackageSelect.txtPackagePath.Text)
+            Assert.True(File.Exists(Path.Combine(Flash, "kernel.img")))
             Assert.True(Forms._04a_PackageSelect.btnNext.Enabled)
 
             Forms._04a_PackageSelect.btnNext.PerformClick()

@@ -38,7 +38,12 @@ Module Wizard
         Forms._03_Options1.btnNext.PerformClick()
     End Sub
 
+    ' The answering timers; Finish stops those with handlers left over.
+    Private ReadOnly answering As New List(Of Timer)
+
     Public Sub Finish()
+        answering.ForEach(Sub(t) t.Stop())
+        answering.Clear()
         Forms.Main.Close()
     End Sub
 
@@ -62,6 +67,7 @@ Module Wizard
                     End If
                 Next
             End Sub
+        answering.Add(timer)
         timer.Start()
         Return seen
     End Function
