@@ -31,12 +31,12 @@ Public Class _04a_PackageSelect
             lblStatus.Text = "Unpacking bundle..."
             unzip(FileName, TempDir & "\pkgtemp")
         Catch ex As Exception
-            MsgBox("Please select a valid bundle!" & Chr(13) & Chr(10) & ex.Message.ToString)
+            MsgBox("Please select a valid bundle!" & vbCrLf & ex.Message)
             Exit Sub
         End Try
         lblStatus.Text = "Checking package contents' MD5 hash"
         If Not File.Exists(TempDir & "\pkgtemp\pkg.zip") OrElse Not File.Exists(TempDir & "\pkgtemp\pkg.md5") Then
-            MsgBox("Please select a valid bundle!" & Chr(13) & Chr(10) & "It holds no pkg.zip or pkg.md5")
+            MsgBox("Please select a valid bundle!" & vbCrLf & "It holds no pkg.zip or pkg.md5")
             Exit Sub
         End If
         Dim newMD5 As String = MD5.GetMD5Hash(TempDir & "\pkgtemp\pkg.zip")
