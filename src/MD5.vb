@@ -9,8 +9,7 @@ Module MD5
     Public Function GetMD5Hash(ByVal filepath As String) As String
         Using f = New System.IO.FileStream(filepath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Using hasher = New MD5CryptoServiceProvider
-                Dim retVal = hasher.ComputeHash(f)
-                Return ByteArrayToString(retVal)
+                Return ByteArrayToString(hasher.ComputeHash(f))
             End Using
         End Using
     End Function
