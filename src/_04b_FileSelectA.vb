@@ -49,7 +49,6 @@ Public Class _04b_FileSelectA
                     txtBootloader.Text = "Bootloader staged for flash"
                 End If
             End If
-        Else
         End If
     End Sub
 
