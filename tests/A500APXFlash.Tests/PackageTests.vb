@@ -12,12 +12,12 @@ Public Class PackageTests
                 End Using
             Next
         End Using
-        File.WriteAllText(Path.Combine(Path.GetDirectoryName(pkgZip), "pkg.md5"),
-                          If(md5, A500APXFlash.MD5.GetMD5Hash(pkgZip)))
+        Dim pkgMd5 As String = Path.Combine(Path.GetDirectoryName(pkgZip), "pkg.md5")
+        File.WriteAllText(pkgMd5, If(md5, A500APXFlash.MD5.GetMD5Hash(pkgZip)))
         Dim bundle As String = pkgZip & ".a500apx"
         Using b = ZipFile.Open(bundle, ZipArchiveMode.Create)
             b.CreateEntryFromFile(pkgZip, "pkg.zip")
-            b.CreateEntryFromFile(Path.Combine(Path.GetDirectoryName(pkgZip), "pkg.md5"), "pkg.md5")
+            b.CreateEntryFromFile(pkgMd5, "pkg.md5")
         End Using
         Return bundle
     End Function
